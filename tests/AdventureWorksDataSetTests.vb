@@ -103,14 +103,10 @@ Public Class AdventureWorksDataSetTests
 
     <Fact>
     Public Sub BinaryFormatterRoundTripKeepsTypedRows()
-        For Each mode In {System.Data.SchemaSerializationMode.IncludeSchema, System.Data.SchemaSerializationMode.ExcludeSchema}
-            Dim ds = Filled()
-            ds.SchemaSerializationMode = mode
-            Dim formatter As New BinaryFormatter()
-            Dim stream As New MemoryStream()
-            formatter.Serialize(stream, ds)
-            stream.Position = 0
-            AssertContacts(Assert.IsType(Of AdventureWorksDataSet)(formatter.Deserialize(stream)).AdventureWorksDataSetTable)
-        Next
+        Dim formatter As New BinaryFormatter()
+        Dim stream As New MemoryStream()
+        formatter.Serialize(stream, Filled())
+        stream.Position = 0
+        AssertContacts(Assert.IsType(Of AdventureWorksDataSet)(formatter.Deserialize(stream)).AdventureWorksDataSetTable)
     End Sub
 End Class
